@@ -127,8 +127,7 @@ Partial Public Class RepublicaClass
 
 
     Public Function Helper_FactionLawSupportScore(ByVal facId As Integer, ByVal lawId As Integer) As ModifierPlusText
-        Dim result As ModifierPlusText
-        Return result
+        Return New ModifierPlusText()
     End Function
     Public Function Helper_VoterblockSize(ByVal regId As Integer, Optional ByVal facId As Integer = -1, Optional ByVal zoneId As Integer = -1,
                                                 Optional ByVal adjustForVoteSystem As Boolean = True, Optional ByVal valueX As Integer = -1) As SimpleList
@@ -202,8 +201,7 @@ Partial Public Class RepublicaClass
     End Function
 
     Public Function Helper_PPreduction() As ModifierPlusText
-        Dim result As ModifierPlusText
-        Return result
+        Return New ModifierPlusText()
     End Function
 
     Public Function GetOligarchsThatProfitFromZoneWorkers(ByVal zoneId As Integer, ByVal regId As Integer) As SimpleList
